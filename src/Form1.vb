@@ -123,11 +123,11 @@ Public Class Form1
 
     End Sub
 
-    Private Sub TSTART_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSTOP.TextChanged
+    Private Sub TSTOP_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSTOP.TextChanged
 
     End Sub
 
-    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSTART.TextChanged
+    Private Sub TSTART_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSTART.TextChanged
 
     End Sub
 

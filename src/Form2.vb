@@ -87,7 +87,7 @@ Public Class Form2
 
     End Sub
 
-    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Setpulse = 20
         Dim folder As String = ""
         Dim pref2 As System.IO.StreamWriter
