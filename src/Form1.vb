@@ -60,8 +60,7 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Form2.Setpulse = 0 Then
-            Dim errorMessage As New Integer
-            errorMessage = MsgBox("Please select Beats to Count", MsgBoxStyle.OkOnly, "Error")
+            MsgBox("Please select Beats to Count", MsgBoxStyle.OkOnly, "Error")
             Exit Sub
         End If
 
@@ -73,36 +72,34 @@ Public Class Form1
 
         Else
 
-            Dim s1 As Date
-            Dim r1 As Date
+            Dim starttime As Date
+            Dim stoptime As Date
             Dim pulserate As Integer
-            s1 = Now()
+            starttime = Now()
             HR.Text = ""
-            TSTART.Text = CType(s1, String)
+            TSTART.Text = CType(starttime, String)
             SEC.Text = "N/A"
             TSTOP.Text = "N/A"
             STATUS.Text = "Counting"
-            Dim MESSAGE1 As String
-            MESSAGE1 = "Press OK to stop after " & CStr(Form2.Setpulse) & " beats counted"
-            Dim errorMessage As New Integer
+            Dim message As String
+            message = "Press OK to stop after " & CStr(Form2.Setpulse) & " beats counted"
             ' The elapsed time therefore includes how long the user takes to press OK after the
             ' last beat, not just the beats themselves.
-            errorMessage = MsgBox(MESSAGE1, MsgBoxStyle.OkOnly, "Counting...")
+            MsgBox(message, MsgBoxStyle.OkOnly, "Counting...")
             'after this the program halts until Dialogue box entry clicked
-            r1 = Now()
-            Dim a1 As Integer
+            stoptime = Now()
+            Dim seconds As Integer
             ' DateDiff by seconds gives whole seconds only, so the rate below is computed from a
             ' truncated interval.
-            a1 = DateDiff(DateInterval.Second, s1, r1)
-            SEC.Text = CType(a1, String)
-            TSTOP.Text = CType(r1, String)
+            seconds = DateDiff(DateInterval.Second, starttime, stoptime)
+            SEC.Text = CType(seconds, String)
+            TSTOP.Text = CType(stoptime, String)
             STATUS.Text = "Done"
 
             ' Rejecting anything under 5 seconds also keeps the division below from ever dividing
             ' by zero.
-            If a1 < 5 Then
-                Dim errorMessage2 As New Integer
-                errorMessage2 = MsgBox("Time interval too short, measure pulse for a longer interval", MsgBoxStyle.OkOnly, "Error")
+            If seconds < 5 Then
+                MsgBox("Time interval too short, measure pulse for a longer interval", MsgBoxStyle.OkOnly, "Error")
                 STATUS.Text = "ERROR"
                 Exit Sub
             End If
@@ -112,9 +109,9 @@ Public Class Form1
                 MsgBox("Invalid Pulse rate, try again")
 
             Else
-                ' 60 / a1 is floating point and the Integer assignment rounds it. For example, 30
-                ' beats in 20 s gives 90, and 10 beats in 7 s gives 85.71, which becomes 86.
-                pulserate = (Form2.Setpulse * (60 / a1))
+                ' 60 / seconds is floating point and the Integer assignment rounds it. For example,
+                ' 30 beats in 20 s gives 90, and 10 beats in 7 s gives 85.71, which becomes 86.
+                pulserate = (Form2.Setpulse * (60 / seconds))
                 HR.Text = CType(pulserate, String)
 
             End If
