@@ -28,11 +28,11 @@ Public Class Form5
         End Try
 
         If File.Exists(user_appdata_path & "\ep-pref.txt") Then
-            Dim rundisclaim As New System.IO.StreamReader(user_appdata_path & "\ep-pref.txt")
-            ' The whole file is taken unparsed, including any trailing newline, and shown in Beats
-            ' as is.
-            Form2.Setpulse = rundisclaim.ReadToEnd
-            rundisclaim.Close()
+            Dim sRead As New System.IO.StreamReader(user_appdata_path & "\ep-pref.txt")
+            ' The whole file is converted to the number of beats, so the placeholder "000000" gives
+            ' 0, and Beats shows that number.
+            Form2.Setpulse = sRead.ReadToEnd
+            sRead.Close()
             Form1.Beats.Text = Form2.Setpulse
             Form1.Show()
             ' Each screen opens at this position so switching looks like one window.
