@@ -29,7 +29,7 @@ Public Class Form4
 
     Private Sub Form4_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' On any other platform About stays without text.
-        Dim os As String = Environment.OSVersion.Platform
+        Dim os As PlatformID = Environment.OSVersion.Platform
         If os = PlatformID.WinCE Then
             About.Text = "EasyPulse for Pocket PC"
         End If
